@@ -56,12 +56,15 @@ Public Module Ui
         Next
     End Sub
 
-    ''' <summary>A field of the object, private ones too.</summary>
+    ''' <summary>A field or property of the object, private ones too (a WithEvents field is a property).</summary>
     Public Function Field(ByVal target As Object, ByVal name As String) As Object
+        Const all As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
         Dim type As Type = target.GetType()
         Do
-            Dim info As FieldInfo = type.GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+            Dim info As FieldInfo = type.GetField(name, all)
             If info IsNot Nothing Then Return info.GetValue(target)
+            Dim prop As PropertyInfo = type.GetProperty(name, all)
+            If prop IsNot Nothing Then Return prop.GetValue(target)
             type = type.BaseType
         Loop
     End Function
@@ -81,6 +84,6 @@ Public Module Ui
 
     ''' <summary>Puts the fingers on the stand-in scanner; none leaves it empty.</summary>
     Public Sub PlaceFingers(ParamArray files As String())
-        Environment.SetEnvironmentVariable("STANDIN_FINGER", If(files.Length = 0, Nothing, String.Join(Path.PathSeparator, files)))
+        Environment.SetEnvironmentVariable("STANDIN_FINGER", If(files Is Nothing OrElse files.Length = 0, Nothing, String.Join(Path.PathSeparator, files)))
     End Sub
 End Module
