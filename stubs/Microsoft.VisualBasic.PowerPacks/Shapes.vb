@@ -23,10 +23,16 @@ Public Class ShapeContainer
 
     Public Sub New()
         Dock = DockStyle.Fill
+        ' Transparent, so that the parent's own drawing, such as a group box's frame, shows through.
+        SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        BackColor = Color.Transparent
     End Sub
 
     Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
         MyBase.OnParentChanged(e)
+        If Parent Is Nothing Then Return
+        ' The parent may be in a suspended layout that resumes without a layout pass.
+        Bounds = Parent.DisplayRectangle
         SendToBack()
     End Sub
 

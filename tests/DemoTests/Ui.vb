@@ -9,8 +9,16 @@ Imports System.Reflection
 ''' </summary>
 Public Module Ui
 
-    ''' <summary>A folder of this test run's own for the files that the tests make.</summary>
-    Public ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "demotests-" & Guid.NewGuid().ToString("N"))).FullName
+    ''' <summary>The folder for the files that the tests make, emptied as a test run starts.</summary>
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "demotests")
+
+    Sub New()
+        If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
+        Directory.CreateDirectory(Folder)
+        ' Mono's file dialog falls back to the desktop folder when the folder it used last is gone, and
+        ' loops on an error when that is missing too, as it is on a machine with no desktop.
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Folder)
+    End Sub
 
     ''' <summary>Shows the form as the program does, which runs its Load.</summary>
     Public Function Start(Of T As {Form, New})() As T
