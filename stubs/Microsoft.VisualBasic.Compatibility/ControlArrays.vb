@@ -40,6 +40,7 @@ Namespace VB6
         Protected Overridable Sub HookEvents(ByVal ctl As T)
         End Sub
 
+        ' Nothing waits for the end of initialization: events reach the array from SetIndex on.
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
