@@ -72,6 +72,10 @@ Friend Class frmMain
         ' Error process
         'UPGRADE_WARNING: ÊÍæíá ErrorCode ÅáÜ UCBioBSPCOMLib.IUCBioBSP
         If objUCBioBSP.ErrorCode = 0 Then
+            ' RemoveFp took every entry of the user, so every row of the user goes.
+            For i As Integer = ListSearchDB.Items.Count - 1 To 0 Step -1
+                If CInt(ListSearchDB.Items(i).Text) = index Then ListSearchDB.Items.RemoveAt(i)
+            Next
             MsgBox("Succeeded to delete data!", MsgBoxStyle.OKOnly, "Success")
         Else
             'UPGRADE_WARNING: ÊÍæíá ErrorDescription ÅáÜ UCBioBSPCOMLib.IUCBioBSP
@@ -89,12 +93,11 @@ Friend Class frmMain
 			Exit Sub
 		End If
 		
-		' IsNumeric also accepts values such as 40000 or 2.5. CShort throws OverflowException
-		' outside -32768 to 32767 and rounds halves to even, so 2.5 becomes 2.
-		Dim userID As Short = 0 ' User ID
+		' IsNumeric also accepts values such as 2.5. CInt rounds halves to even, so 2.5 becomes 2.
+		Dim userID As Integer = 0 ' User ID
 		
 		' Get the value of userID
-		userID = CShort(txtUserID.Text)
+		userID = CInt(txtUserID.Text)
 		
 		Dim i As Integer
         Dim fingerCount As Short
@@ -128,9 +131,7 @@ Friend Class frmMain
                     End If
                 Next i
                 ' The next user ID is suggested only after a successful add, so "1" becomes "2".
-                ' The sum is an Integer, so 32767 becomes "32768", which CShort rejects on the
-                ' next enroll.
-                Me.txtUserID.Text = CStr(CShort(Me.txtUserID.Text) + 1)
+                Me.txtUserID.Text = CStr(CInt(Me.txtUserID.Text) + 1)
             Else
                 'UPGRADE_WARNING: ÊÍæíá ErrorCode ÅáÜ UCBioBSPCOMLib.IUCBioBSP
                 'UPGRADE_WARNING: ÊÍæíá ErrorDescription ÅáÜ UCBioBSPCOMLib.IUCBioBSP
@@ -217,7 +218,7 @@ Friend Class frmMain
 		' From here to the end of this handler, run-time errors are skipped and execution
 		' continues with the next statement, including errors from the database calls below.
 		On Error Resume Next
-		CommonDialogOpen.ShowDialog() ' Show the 'Open File' dialog
+		If CommonDialogOpen.ShowDialog() = DialogResult.Cancel Then Exit Sub ' Show the 'Open File' dialog
 		' The name is copied so that the other dialog starts from the same file.
 		CommonDialogSave.FileName = CommonDialogOpen.FileName
 		If Err.Number = 2 Then
@@ -274,7 +275,7 @@ Friend Class frmMain
 		CommonDialogOpen.Filter = "UFS Files (*.UFS)|*.UFS|All Files|*.*||"
 		CommonDialogSave.Filter = "UFS Files (*.UFS)|*.UFS|All Files|*.*||"
 		On Error Resume Next
-		CommonDialogSave.ShowDialog() ' Show the 'Save File' dialog
+		If CommonDialogSave.ShowDialog() = DialogResult.Cancel Then Exit Sub ' Show the 'Save File' dialog
 		CommonDialogOpen.FileName = CommonDialogSave.FileName
 		If Err.Number = 2 Then
 			On Error GoTo 0

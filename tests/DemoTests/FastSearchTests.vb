@@ -73,22 +73,19 @@ Public Class FastSearchTests
 
     <Fact>
     Public Sub DeleteRemovesTheSelectedUsersFingers()
-        Enroll(1, fingerA)
+        Enroll(1, fingerA, nobody)
         Enroll(2, fingerB)
-        form.ListSearchDB.Items(0).Selected = True
+        form.ListSearchDB.Items(1).Selected = True
         Assert.Equal({"Succeeded to delete data!"}, Click(form.cmdDelete, "OK"))
+        Assert.Equal({"2"}, Rows())
         Assert.Empty(Identify(fingerA).Item1)
         Assert.Equal({"2"}, Identify(fingerB).Item1)
     End Sub
 
     <Fact>
-    Public Sub DeleteAsksForASelectionAndReportsAUserThatIsGone()
+    Public Sub DeleteAsksForASelection()
         Enroll(1, fingerA, fingerB)
         Assert.Equal({"Select item ..."}, Click(form.cmdDelete, "OK"))
-        form.ListSearchDB.Items(0).Selected = True
-        Click(form.cmdDelete, "OK")
-        form.ListSearchDB.Items(1).Selected = True
-        Assert.Matches("^.+ \[[1-9][0-9]*\]$", Assert.Single(Click(form.cmdDelete, "OK")))
     End Sub
 
     <Fact>
@@ -116,6 +113,20 @@ Public Class FastSearchTests
             Click(again.cmdIdentify)
             Assert.Equal("7", again.ListResult.Items(0).Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveAndLoadDoNothingWhenTheDialogIsCancelled()
+        Dim file As String = Path.Combine(Folder, "cancelled.ufs")
+        Enroll(7, fingerA)
+        Click(form.cmdSave, file, "OK")
+        Enroll(8, fingerB)
+        Assert.Single(Click(form.cmdLoad, "Yes", "Cancel"))
+        Assert.Equal({"7", "8"}, Rows())
+        Assert.Equal({"8"}, Identify(fingerB).Item1)
+        System.IO.File.Delete(file)
+        Assert.Empty(Click(form.cmdSave, "Cancel"))
+        Assert.False(System.IO.File.Exists(file))
     End Sub
 
     <Fact>

@@ -30,7 +30,7 @@ Public Module Ui
 
     ''' <summary>
     ''' Clicks the button. Each message box or file dialog that opens meanwhile takes the next answer:
-    ''' a message box the name of its button to press (OK, Yes, No), a file dialog the file to choose.
+    ''' a message box the name of its button to press (OK, Yes, No), a file dialog the file to choose or Cancel.
     ''' Returns the texts of the message boxes, in order; answers that no window took are dropped.
     ''' </summary>
     Public Function Click(ByVal button As Button, ParamArray answers As String()) As List(Of String)
@@ -53,7 +53,7 @@ Public Module Ui
             If pending.Count = 0 Then
                 messages.Add("(a window that the test did not expect)")
                 window.DialogResult = DialogResult.Cancel
-            ElseIf kind = "MessageBoxForm" Then
+            ElseIf kind = "MessageBoxForm" OrElse pending.Peek() = "Cancel" Then
                 window.DialogResult = CType([Enum].Parse(GetType(DialogResult), pending.Dequeue()), DialogResult)
             Else
                 Dim dialog As Object = Field(window, "owner")
