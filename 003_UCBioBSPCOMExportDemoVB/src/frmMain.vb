@@ -97,8 +97,8 @@ Friend Class frmMain
 				
 				CommonDialogOpen.FileName = ""
 				CommonDialogSave.FileName = ""
-				' Stays in force for the rest of the method, so later runtime errors are skipped
-				' and the ErrorCode checks are the only failure signal.
+				' Stays in force for the rest of the method, so later runtime errors are skipped;
+				' the ErrorCode checks, and Err after the template files are written, report them.
 				On Error Resume Next
 				CommonDialogSave.ShowDialog()
 				' Later code reads the name from the open dialog, so the save dialog's choice is
@@ -144,7 +144,11 @@ Friend Class frmMain
 									FileClose(nHandle)
 								Next intSampleIDX
 							Next i
-							MsgBox("Succeeded to save template file(s).")
+							If Err.Number = 0 Then
+								MsgBox("Succeeded to save template file(s).")
+							Else
+								MsgBox("Failed to save template file(s) (" & Err.Number & ")")
+							End If
 						Else
 							MsgBox("Failed to export data (" & objUCBioBSP.ErrorCode & ")")
 						End If
@@ -155,7 +159,7 @@ Friend Class frmMain
 							intFPCount = objFPImage.TotalFingerCount
 							For i = 0 To intFPCount - 1
 								intFingerID = objFPImage.FingerID(i)
-								sFolder = Strings.Left(sFolder, Len(sFolder) - 4)
+								sFolder = Strings.Left(sFileName, Len(sFileName) - 4)
 								sFolder = sFolder & "_" & CStr(i) & sExtName
 								If Not Dir(sFolder) = "" Then
 									Kill(sFolder)
@@ -191,7 +195,7 @@ Friend Class frmMain
 		CommonDialogSave.Filter = "UCT Files (*.uct)|*.uct|All Files|*.*||"
 		
 		On Error Resume Next
-		CommonDialogOpen.ShowDialog()
+		If CommonDialogOpen.ShowDialog() = DialogResult.Cancel Then Exit Sub
 		CommonDialogSave.FileName = CommonDialogOpen.FileName
 		
 		If Err.Number = 2 Then

@@ -42,6 +42,8 @@ Public Class ExportTests
             Assert.Equal(a.Length, b.Length)
             Assert.NotEqual(a, b)
         Next
+        Directory.CreateDirectory(Path.Combine(Folder, "taken_1_0.uct"))
+        Assert.Matches("^Failed to save template file\(s\) \([1-9][0-9]*\)$", Assert.Single(Export(fingerA, 0, "taken.uct")))
     End Sub
 
     <Fact>
@@ -76,6 +78,7 @@ Public Class ExportTests
             Assert.Equal({"Succeeded to verify!"}, ImportAndVerify(fingerA, i, "v" & i & "_1_0.uct"))
         Next
         Assert.Equal({"Failed to verify!"}, ImportAndVerify(fingerB, 0, "v0_1_0.uct"))
+        Assert.Empty(Click(form.cmdImport, "Cancel"))
     End Sub
 
     <Fact>
