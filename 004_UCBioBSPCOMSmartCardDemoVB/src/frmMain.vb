@@ -12,10 +12,12 @@ Friend Class frmMain
     Dim WithEvents objUCBioBSP As UCBioBSP
     Dim objDevice As IDevice
     Dim objSmartCard As ISmartCard
+    ' The enumeration index of each device in the combo after Auto_Detect.
+    Dim nEnumIndex As New List(Of Short)
 
 
     ''' <summary>
-    ''' The auth mode and key are set from the chosen radio button before each block read.
+    ''' The auth mode and key are set from the chosen radio button before each block read or write.
     ''' </summary>
     Private Sub SetAuthModeAndKey()
 
@@ -58,11 +60,11 @@ Friend Class frmMain
 
         Dim nDeviceID As Object = CObj(0)
         Dim strDeviceName As Object
-        ' Combo index 0 is Auto_Detect, so enumeration index n sits at combo index n + 1. This
-        ' holds only while every enumerated device has a combo entry.
-        If (comboDevice.SelectedIndex > 0) Then nDeviceID = objDevice.EnumDeviceNameID(comboDevice.SelectedIndex - 1)
+        ' Combo index 0 is Auto_Detect, so the device at combo index n + 1 has enumeration index
+        ' nEnumIndex(n).
+        If (comboDevice.SelectedIndex > 0) Then nDeviceID = objDevice.EnumDeviceNameID(nEnumIndex(comboDevice.SelectedIndex - 1))
         If comboDevice.SelectedIndex > 0 Then
-            strDeviceName = objDevice.DeviceID(nDeviceID, objDevice.EnumDeviceInstance(comboDevice.SelectedIndex - 1))
+            strDeviceName = objDevice.DeviceID(nDeviceID, objDevice.EnumDeviceInstance(nEnumIndex(comboDevice.SelectedIndex - 1)))
         Else
             strDeviceName = CObj(255)
 
@@ -77,9 +79,9 @@ Friend Class frmMain
         If objUCBioBSP.ErrorCode = 0 Then
             labelStatus.Text = "Succeeded to open device."
             If (comboDevice.SelectedIndex > 0) Then
-                nDeviceID = objDevice.EnumDeviceNameID(comboDevice.SelectedIndex - 1)
+                nDeviceID = objDevice.EnumDeviceNameID(nEnumIndex(comboDevice.SelectedIndex - 1))
                 If (nDeviceID <> 0) Then
-                    labelStatus.Text = labelStatus.Text + " - " + objDevice.EnumDeviceDescription(comboDevice.SelectedIndex - 1)
+                    labelStatus.Text = labelStatus.Text + " - " + objDevice.EnumDeviceDescription(nEnumIndex(comboDevice.SelectedIndex - 1))
 
                 End If
 
@@ -197,6 +199,8 @@ Friend Class frmMain
         Dim strData As Object
         Dim byteData(16) As Byte
 
+        SetAuthModeAndKey()
+
         ' Each of the 16 boxes must hold hex text, or the conversion to Byte throws.
         For i = 0 To 15
             strData = "&H" + txtBlockData(i).Text
@@ -236,6 +240,7 @@ Friend Class frmMain
 
                 If nDeviceID <> 0 Then
                     comboDevice.Items.Add(objDevice.EnumDeviceName(i) + " - " + objDevice.EnumDeviceDescription(i))
+                    nEnumIndex.Add(i)
 
                 End If
             Next

@@ -47,15 +47,15 @@ Public Class SmartCardTests
         Return form.labelStatus.Text
     End Function
 
-    Private Sub WriteBlock(ByVal sector As Integer, ByVal blockNumber As Integer, ByVal hex As String)
+    Private Function WriteBlock(ByVal sector As Integer, ByVal blockNumber As Integer, ByVal hex As String) As String
         form.txtSectorNum.Text = CStr(sector)
         form.txtBlockNum.Text = CStr(blockNumber)
         For i As Short = 0 To 15
             form.txtBlockData(i).Text = hex.Substring(2 * i, 2)
         Next
         Click(form.cmdWriteBlock)
-        Assert.Equal("Succeeded to write block!", form.labelStatus.Text)
-    End Sub
+        Return form.labelStatus.Text
+    End Function
 
     <Fact>
     Public Sub SelectOpensTheChosenDevice()
@@ -106,8 +106,9 @@ Public Class SmartCardTests
     <Fact>
     Public Sub WriteBlockKeepsTheBytesOnTheCard()
         Click(form.cmdRFPowerON)
-        ReadBlock(2, 1)
-        WriteBlock(2, 1, "0102030405060708090A0B0C0D0E0F10")
+        Assert.Equal("Succeeded to write block!", WriteBlock(2, 1, "0102030405060708090A0B0C0D0E0F10"))
+        SetKey(form.txtKeyA, "A0A1A2A3A4A5")
+        Assert.Matches("^Failed to write block!" & Failure, WriteBlock(2, 1, New String("F"c, 32)))
         Using again As frmMain = Start(Of frmMain)()
             Click(again.cmdRFPowerON)
             again.txtSectorNum.Text = "2"
@@ -121,7 +122,7 @@ Public Class SmartCardTests
     Public Sub WritingATrailerChangesTheSectorsKeys()
         Click(form.cmdRFPowerON)
         ReadBlock(3, 3)
-        WriteBlock(3, 3, "A0A1A2A3A4A5FF078069B0B1B2B3B4B5")
+        Assert.Equal("Succeeded to write block!", WriteBlock(3, 3, "A0A1A2A3A4A5FF078069B0B1B2B3B4B5"))
         Assert.Matches("^Failed to read block!" & Failure, ReadBlock(3, 0))
         SetKey(form.txtKeyA, "A0A1A2A3A4A5")
         Assert.Equal("Succeeded to read block!", ReadBlock(3, 0))
