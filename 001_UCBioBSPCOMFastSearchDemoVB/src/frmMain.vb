@@ -63,18 +63,18 @@ Friend Class frmMain
 		End If
 		
         'UPGRADE_WARNING: åä áÇ ÊÚãá ãÌÑÏ ÇáÊÍãíá. áÇ íÊã ÊÍÏíË ÇáÔäÇÊÑÏÇÎá ãä ÎÇáá ÇáãÓÇÚÏ. ˜äÒ/Microsoft.VisualBasic–ÏÇÎáÇÊ ãÚíäÉ.1096-ÇáÊÍãíá
-        Dim index As Object = CInt(ListSearchDB.SelectedItems(0).Text)
+        Dim userID As Object = CInt(ListSearchDB.SelectedItems(0).Text)
         'UPGRADE_WARNING: ÊÍæíá Item ÅáÜ Integer ÊÒíÏ ãä ãÎÇØÑ æÞÊ ÇáÊÔÛíá.
-        Dim userid As Object, position, samplenum As Integer
+        Dim fingerID As Object, sampleNumber As Integer
         'UPGRADE_ISSUE: IFastSearch method objFastSearch.RemoveFp was not upgraded. Ãí˜CodeÇáãÓÇÚÏ ÚáÞ æ ÇáÊÃ˜Ï ãä ÊÍæíáåÇ ÇáíÏæíÇð. 
-        objFastSearch.RemoveFp(index, userid, position)
+        objFastSearch.RemoveFp(userID, fingerID, sampleNumber)
 		
         ' Error process
         'UPGRADE_WARNING: ÊÍæíá ErrorCode ÅáÜ UCBioBSPCOMLib.IUCBioBSP
         If objUCBioBSP.ErrorCode = 0 Then
             ' RemoveFp took every entry of the user, so every row of the user goes.
             For i As Integer = ListSearchDB.Items.Count - 1 To 0 Step -1
-                If CInt(ListSearchDB.Items(i).Text) = index Then ListSearchDB.Items.RemoveAt(i)
+                If CInt(ListSearchDB.Items(i).Text) = userID Then ListSearchDB.Items.RemoveAt(i)
             Next
             MsgBox("Succeeded to delete data!", MsgBoxStyle.OKOnly, "Success")
         Else
@@ -232,7 +232,6 @@ Friend Class frmMain
 		Me.objFastSearch.ClearDB()
 		
 		
-		Dim i As Object
 		Dim pInfo As ITemplateInfo
 		Dim ListItem As Object
 		Dim fn As String = ""
