@@ -19,16 +19,16 @@ Friend Class frmMain
 	Private Sub cmdExport_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExport.Click
 		Dim nTypeIDX As Object
 		Dim i As Object
-		Dim lngTemplate() As Byte
+		Dim abyTemplate() As Byte
 		Dim abyBuffer() As Byte
 		Dim nHandle As Short
 		Dim sFilter As String
 		Dim sExtName As String
-		Dim sFolder As String
+		Dim sFilePath As String
 		Dim sFileName As String
 		Dim nFormat As Short
 		Dim lngTemplateLen As Integer
-		Dim intFingerIDX As Object
+		Dim intFingerCount As Object
 		Dim intSampleNumber As Object
 		Dim intFingerID As Object
 		Dim intSampleIDX As Object
@@ -46,7 +46,7 @@ Friend Class frmMain
 				sFilter = "UCT Files (*.uct)|*.uct|All Files|*.*||"
 				sExtName = ".uct"
 				
-				lngTemplate = objExtraction.FIR
+				abyTemplate = objExtraction.FIR
 				
 				' Stops at the first checked button; if none is checked, the template type stays 0
 				' with the .uct filter.
@@ -110,19 +110,19 @@ Friend Class frmMain
 					Exit Sub
 				End If
 				
-				sFolder = CommonDialogOpen.FileName
-				sFileName = sFolder
+				sFilePath = CommonDialogOpen.FileName
+				sFileName = sFilePath
 				' An empty name, as after a cancelled dialog, writes nothing.
-				If sFolder <> "" Then
+				If sFilePath <> "" Then
 					If Not bIsImage Then
 						' The parentheses pass the template as an expression, so Export cannot
 						' replace the caller's array.
-						objFPData.Export((lngTemplate), nTemplateType)
+						objFPData.Export((abyTemplate), nTemplateType)
 						
 						If objUCBioBSP.ErrorCode = 0 Then
-							intFingerIDX = objFPData.TotalFingerCount
+							intFingerCount = objFPData.TotalFingerCount
 							intSampleNumber = objFPData.SampleNumber
-							For i = 0 To intFingerIDX - 1
+							For i = 0 To intFingerCount - 1
 								intFingerID = objFPData.FingerID(i)
 								For intSampleIDX = 0 To intSampleNumber - 1
 									lngTemplateLen = objFPData.FPSampleDataLength(intFingerID, intSampleIDX)
@@ -131,15 +131,15 @@ Friend Class frmMain
 									' Drops the last four characters of the chosen name, assumed
 									' to be the extension, then adds finger ID and sample index,
 									' e.g. "C:\fp.uct" becomes "C:\fp_1_0.uct".
-									sFolder = Strings.Left(sFileName, Len(sFileName) - 4)
-									sFolder = sFolder & "_" & CStr(intFingerID) & "_" & CStr(intSampleIDX) & ".uct"
+									sFilePath = Strings.Left(sFileName, Len(sFileName) - 4)
+									sFilePath = sFilePath & "_" & CStr(intFingerID) & "_" & CStr(intSampleIDX) & ".uct"
 									' A Binary open does not truncate, so an older, longer file
 									' would otherwise keep its trailing bytes.
-									If Not Dir(sFolder) = "" Then
-										Kill(sFolder)
+									If Not Dir(sFilePath) = "" Then
+										Kill(sFilePath)
 									End If
 									nHandle = FreeFile
-									FileOpen(nHandle, sFolder, OpenMode.Binary, OpenAccess.Write)
+									FileOpen(nHandle, sFilePath, OpenMode.Binary, OpenAccess.Write)
 									FilePut(nHandle, abyBuffer, , False)
 									FileClose(nHandle)
 								Next intSampleIDX
@@ -159,12 +159,12 @@ Friend Class frmMain
 							intFPCount = objFPImage.TotalFingerCount
 							For i = 0 To intFPCount - 1
 								intFingerID = objFPImage.FingerID(i)
-								sFolder = Strings.Left(sFileName, Len(sFileName) - 4)
-								sFolder = sFolder & "_" & CStr(i) & sExtName
-								If Not Dir(sFolder) = "" Then
-									Kill(sFolder)
+								sFilePath = Strings.Left(sFileName, Len(sFileName) - 4)
+								sFilePath = sFilePath & "_" & CStr(i) & sExtName
+								If Not Dir(sFilePath) = "" Then
+									Kill(sFilePath)
 								End If
-								objFPImage.Save(sFolder, nFormat, intFingerID, 0)
+								objFPImage.Save(sFilePath, nFormat, intFingerID, 0)
 								If objUCBioBSP.ErrorCode <> 0 Then
 									Exit For
 								End If
@@ -183,12 +183,12 @@ Friend Class frmMain
 	End Sub
 	
 	Private Sub cmdImport_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdImport.Click
-		Dim lngTemplate() As Byte
+		Dim abyTemplate() As Byte
 		Dim nHandle As Short
 		Dim sFileName As String = ""
 		Dim lngTemplateLen As Integer
 		Dim intSampleNumber As Object
-		Dim intSampleIDX As Object
+		Dim nTypeIDX As Object
 		Dim intTemplateType As Short
 		
 		CommonDialogOpen.Filter = "UCT Files (*.uct)|*.uct|All Files|*.*||"
@@ -210,13 +210,13 @@ Friend Class frmMain
 			lngTemplateLen = LOF(nHandle)
 			' ReDim takes an upper bound, so a 400-byte file gives 401 elements, while the length
 			' passed to Import stays 400.
-			ReDim lngTemplate(lngTemplateLen)
-			FileGet(nHandle, lngTemplate)
+			ReDim abyTemplate(lngTemplateLen)
+			FileGet(nHandle, abyTemplate)
 			FileClose(nHandle)
 			
-			For intSampleIDX = 0 To 5
-				If radioImportTemplateType(intSampleIDX).Checked = True Then
-					Select Case intSampleIDX
+			For nTypeIDX = 0 To 5
+				If radioImportTemplateType(nTypeIDX).Checked = True Then
+					Select Case nTypeIDX
 						Case 0
 							intTemplateType = 400
 						Case 1
@@ -233,7 +233,7 @@ Friend Class frmMain
 			Next 
 			
 			
-			objFPData.Import(1, intSampleNumber, 1, intTemplateType, lngTemplateLen, lngTemplate)
+			objFPData.Import(1, intSampleNumber, 1, intTemplateType, lngTemplateLen, abyTemplate)
 
 			If objUCBioBSP.ErrorCode = 0 Then
 				' The scanner is only needed for the fresh scan, so it is opened just around
