@@ -58,21 +58,21 @@ Friend Class frmMain
 
     Private Sub btnSelect_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnSelect.Click
 
-        Dim nDeviceID As Object = CObj(0)
-        Dim strDeviceName As Object
+        Dim nDeviceID As Object = 0
+        Dim nSelectedDeviceID As Object
         ' Combo index 0 is Auto_Detect, so the device at combo index n + 1 has enumeration index
         ' nEnumIndex(n).
         If (comboDevice.SelectedIndex > 0) Then nDeviceID = objDevice.EnumDeviceNameID(nEnumIndex(comboDevice.SelectedIndex - 1))
         If comboDevice.SelectedIndex > 0 Then
-            strDeviceName = objDevice.DeviceID(nDeviceID, objDevice.EnumDeviceInstance(nEnumIndex(comboDevice.SelectedIndex - 1)))
+            nSelectedDeviceID = objDevice.DeviceID(nDeviceID, objDevice.EnumDeviceInstance(nEnumIndex(comboDevice.SelectedIndex - 1)))
         Else
-            strDeviceName = CObj(255)
+            nSelectedDeviceID = 255
 
         End If
         ' The device that is open now is closed before the selected one is opened.
         objDevice.Close(objDevice.OpenedDeviceID)
 
-        objDevice.Open(strDeviceName)
+        objDevice.Open(nSelectedDeviceID)
 
         ' The SDK reports failures through objUCBioBSP.ErrorCode, so it is checked after every
         ' call.
@@ -137,7 +137,6 @@ Friend Class frmMain
 
         If objUCBioBSP.ErrorCode = 0 Then
             Dim buff() As Byte = objSmartCard.ResultBuffer
-            Dim len As Object = objSmartCard.ResultLength
 
             Dim strSerial As String = ""
             Dim i As Object
